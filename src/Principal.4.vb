@@ -415,11 +415,11 @@ Salida:
         'CALCULO DEL ANGULO FORMADO ENTRE VA Y VB
         AuxMagnVA = CalculaMagnitudVector(XVA_P.Text, YVA_P.Text, ZVA_P.Text)
         AuxMagnVB = CalculaMagnitudVector(XVB_P.Text, YVB_P.Text, ZVB_P.Text)
-        ' 57.29 approximates 180/π and turns the Acos result from radians into degrees. For
-        ' example, A=<1,0,0> and B=<0,1,0> give a dot product of 0, and Acos(0)=1.5708, so the
-        ' display shows 89.99°. If either vector has zero length, the quotient is not a finite
-        ' number and Acos returns NaN.
-        Anguloresult = 57.29 * Acos(ProdPuntoResult / (AuxMagnVA * AuxMagnVB))
+        ' 57.2957 approximates 180/π and turns the Acos result from radians into degrees, as the
+        ' direction angles of the list do. For example, A=<1,0,0> and B=<0,1,0> give a dot product
+        ' of 0, and Acos(0)=1.5708, so the display shows 90°. If either vector has zero length, the
+        ' quotient is not a finite number and Acos returns NaN.
+        Anguloresult = 57.2957 * Acos(ProdPuntoResult / (AuxMagnVA * AuxMagnVB))
         AnguloEntreVectores.Text = Math.Round(Anguloresult, 2) & "°"
         'CALCULO DEL PRODUCTO CRUZ ENTRE VA Y VB
         XVC_P.Text = Math.Round(Val(YVA_P.Text) * Val(ZVB_P.Text) - Val(ZVA_P.Text) * Val(YVB_P.Text), 2)
