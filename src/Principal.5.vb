@@ -203,6 +203,11 @@ Partial Public Class Principal
                     x(1) = Val(PcX_L1.Text) + t(1) * Val(VdX_L1.Text)
                     y(1) = Val(PcY_L1.Text) + t(1) * Val(VdY_L1.Text)
                     z(1) = Val(PcZ_L1.Text) + t(1) * Val(VdZ_L1.Text)
+                    ' The distance is measured to the known point of L2, which is where the segment
+                    ' that AgregaLugaresR4 adds ends.
+                    x(2) = Val(PcX_L2.Text)
+                    y(2) = Val(PcY_L2.Text)
+                    z(2) = Val(PcZ_L2.Text)
                     distancia = CalculaMagnitudVector(x(1) - Val(PcX_L2.Text), y(1) - Val(PcY_L2.Text), z(1) - Val(PcZ_L2.Text))
                     DisL1L2.Text = Math.Round(distancia, 2)
                     PiX_L1L2.Text = "---"
