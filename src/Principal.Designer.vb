@@ -3381,10 +3381,7 @@ Partial Class Principal
         Me.ClientSize = New System.Drawing.Size(831, 520)
         Me.Controls.Add(Me.GrupoGenerarNuevoLugarGeometrico)
         Me.Controls.Add(Me.GrupoLugaresGeometricos)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
-        Me.MaximizeBox = False
         Me.Name = "Principal"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "GEOMETRIA ANALITICA 3D"
         Me.GrupoLugaresGeometricos.ResumeLayout(False)
         Me.GrupoLugaresGeometricos.PerformLayout()
