@@ -270,6 +270,9 @@ Partial Public Class Principal
         ' NLugares is both the number of stored records and the index of the next free slot.
         NLugares = 0 'Inicialización, en cero para que empiece a contar los lugares geométricos
         VectorCalculado = 0
+        ' Numbers become text with a period, the decimal mark that Val reads, so a fraction adds no
+        ' comma to the comma-separated records where regional settings use a decimal comma.
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
     End Sub
     Private Sub EliminaLugar_Click(sender As Object, e As EventArgs) Handles EliminaLugar.Click 'Elimina los datos de lo que se agrego.
         Dim UserChoice As Integer

@@ -103,11 +103,11 @@ Salida:
                 FP_VdX.Text = FV_VdX.Text
                 FP_VdY.Text = FV_VdY.Text
                 FP_VdZ.Text = FV_VdZ.Text
-                ' The Text is compared numerically, so "0" and "0.0" both count as zero. Text that
-                ' is not a number throws here. A zero direction component means that coordinate is
-                ' constant, so the symmetric form cannot divide by it and shows it as a constant
-                ' instead.
-                If FV_VdX.Text = 0 Then
+                ' Val reads the Text as the rest of the program does, so "0" and "0.0" both count as
+                ' zero, and text that is not a number counts as its leading number. A zero direction
+                ' component means that coordinate is constant, so the symmetric form cannot divide by
+                ' it and shows it as a constant instead.
+                If Val(FV_VdX.Text) = 0 Then
                     FS_IncluirX.Checked = False
                     FS_XConstante.Text = FV_PiX.Text
                 Else
@@ -115,7 +115,7 @@ Salida:
                     FS_PiX.Text = FV_PiX.Text
                     FS_VdX.Text = FV_VdX.Text
                 End If
-                If FV_VdY.Text = 0 Then
+                If Val(FV_VdY.Text) = 0 Then
                     FS_IncluirY.Checked = False
                     FS_YConstante.Text = FV_PiY.Text
                 Else
@@ -123,7 +123,7 @@ Salida:
                     FS_PiY.Text = FV_PiY.Text
                     FS_VdY.Text = FV_VdY.Text
                 End If
-                If FV_VdZ.Text = 0 Then
+                If Val(FV_VdZ.Text) = 0 Then
                     FS_IncluirZ.Checked = False
                     FS_ZConstante.Text = FV_PiZ.Text
                 Else
@@ -143,7 +143,7 @@ Salida:
                 FV_VdX.Text = FP_VdX.Text
                 FV_VdY.Text = FP_VdY.Text
                 FV_VdZ.Text = FP_VdZ.Text
-                If FV_VdX.Text = 0 Then
+                If Val(FV_VdX.Text) = 0 Then
                     FS_IncluirX.Checked = False
                     FS_XConstante.Text = FV_PiX.Text
                 Else
@@ -151,7 +151,7 @@ Salida:
                     FS_PiX.Text = FV_PiX.Text
                     FS_VdX.Text = FV_VdX.Text
                 End If
-                If FV_VdY.Text = 0 Then
+                If Val(FV_VdY.Text) = 0 Then
                     FS_IncluirY.Checked = False
                     FS_YConstante.Text = FV_PiY.Text
                 Else
@@ -159,7 +159,7 @@ Salida:
                     FS_PiY.Text = FV_PiY.Text
                     FS_VdY.Text = FV_VdY.Text
                 End If
-                If FV_VdZ.Text = 0 Then
+                If Val(FV_VdZ.Text) = 0 Then
                     FS_IncluirZ.Checked = False
                     FS_ZConstante.Text = FV_PiZ.Text
                 Else
@@ -413,8 +413,8 @@ Salida:
         ' Only the displayed value is rounded. The angle below uses the unrounded ProdPuntoResult.
         ProdPunto.Text = Math.Round(ProdPuntoResult, 2)
         'CALCULO DEL ANGULO FORMADO ENTRE VA Y VB
-        AuxMagnVA = CalculaMagnitudVector(XVA_P.Text, YVA_P.Text, ZVA_P.Text)
-        AuxMagnVB = CalculaMagnitudVector(XVB_P.Text, YVB_P.Text, ZVB_P.Text)
+        AuxMagnVA = CalculaMagnitudVector(Val(XVA_P.Text), Val(YVA_P.Text), Val(ZVA_P.Text))
+        AuxMagnVB = CalculaMagnitudVector(Val(XVB_P.Text), Val(YVB_P.Text), Val(ZVB_P.Text))
         ' 57.2957 approximates 180/π and turns the Acos result from radians into degrees, as the
         ' direction angles of the list do. For example, A=<1,0,0> and B=<0,1,0> give a dot product
         ' of 0, and Acos(0)=1.5708, so the display shows 90°. If either vector has zero length, the

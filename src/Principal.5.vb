@@ -173,18 +173,21 @@ Partial Public Class Principal
             coef(6) = (Val(VdX_L2.Text) * (Val(PcX_L1.Text) - Val(PcX_L2.Text)) + Val(VdY_L2.Text) * (Val(PcY_L1.Text) - Val(PcY_L2.Text)) + Val(VdZ_L2.Text) * (Val(PcZ_L1.Text) - Val(PcZ_L2.Text)))
 
             ' This determinant equals (d1·d2)² - |d1|²|d2|², which is minus the squared length of
-            ' d1×d2, so it is 0 exactly when the direction vectors are parallel or one of them is
-            ' zero.
+            ' d1×d2, so it is 0 when the direction vectors are parallel or one of them is zero.
+            ' Decimal components leave a rounding residue, so parallel means at most 1E-12 of
+            ' |d1|²|d2|².
             coef(7) = coef(1) * coef(5) - coef(2) * coef(4)
 
-            If (coef(7) = 0) Then
+            If (Math.Abs(coef(7)) <= 0.000000000001 * coef(1) * -coef(5)) Then
                 'SISTEMA DEFICIENTE...ANALIZAR
-                t(1) = (Val(PcX_L2.Text) - Val(PcX_L1.Text)) / Val(VdX_L1.Text)
-                t(2) = (Val(PcY_L2.Text) - Val(PcY_L1.Text)) / Val(VdY_L1.Text)
-                t(3) = (Val(PcZ_L2.Text) - Val(PcZ_L1.Text)) / Val(VdZ_L1.Text)
+                ' coef(8..10) is (Pc2-Pc1)×d1, which is zero when the known point of L2 lies on L1.
+                ' Dividing Pc2-Pc1 by d1 axis by axis would give 0/0 on an axis where d1 is 0.
+                coef(8) = (Val(PcY_L2.Text) - Val(PcY_L1.Text)) * Val(VdZ_L1.Text) - (Val(PcZ_L2.Text) - Val(PcZ_L1.Text)) * Val(VdY_L1.Text)
+                coef(9) = (Val(PcZ_L2.Text) - Val(PcZ_L1.Text)) * Val(VdX_L1.Text) - (Val(PcX_L2.Text) - Val(PcX_L1.Text)) * Val(VdZ_L1.Text)
+                coef(10) = (Val(PcX_L2.Text) - Val(PcX_L1.Text)) * Val(VdY_L1.Text) - (Val(PcY_L2.Text) - Val(PcY_L1.Text)) * Val(VdX_L1.Text)
 
-                If ((t(1) = t(2)) And (t(2) = t(3))) Then
-                    'TODOS LOS VALORES SON IGUALES, QUIERE DECIR QUE ES LA MISMA RECTA, Y ESE VALOR DE t es la misma x, y y z...la recta 2
+                If (Math.Round(CalculaMagnitudVector(coef(8), coef(9), coef(10)) / CalculaMagnitudVector(Val(VdX_L1.Text), Val(VdY_L1.Text), Val(VdZ_L1.Text)), 10) = 0) Then
+                    'EL PUNTO CONOCIDO DE LA RECTA 2 ESTA EN LA RECTA 1, QUIERE DECIR QUE ES LA MISMA RECTA
                     t(1) = 0
                     t(2) = 0
 
@@ -235,7 +238,9 @@ Partial Public Class Principal
                 z(1) = Val(PcZ_L1.Text) + t(1) * Val(VdZ_L1.Text)
                 z(2) = Val(PcZ_L2.Text) + t(2) * Val(VdZ_L2.Text)
 
-                distancia = CalculaMagnitudVector(x(2) - x(1), y(2) - y(1), z(2) - z(1))
+                ' Rounding to 10 decimals drops the residue that decimal inputs leave when the lines
+                ' meet, so the test below and the segment in AgregaLugaresR4 see 0.
+                distancia = Math.Round(CalculaMagnitudVector(x(2) - x(1), y(2) - y(1), z(2) - z(1)), 10)
                 DisL1L2.Text = Math.Round(distancia, 2)
                 'PARA AMBOS CASOS DEBE DARNOS LAS DISTANCIAS ENTRE LAS RECTAS CON VECTORES DIRECTORES DISTINTOS, PERO LAS SOLUCIONES PARA t NO SON IGUALES, PUES O BIEN NO SE INTERSECTAN PERO NO SON PARALELAS, O SI SE INTERSECTAN EN UN SOLO PUNTO
                 If (distancia = 0) Then

@@ -270,7 +270,8 @@ Partial Public Class Principal
                 y(1) = coef(3) * coef(4) - coef(1) * coef(6)
                 z(1) = coef(1) * coef(5) - coef(2) * coef(4)
                 ' Three points on one line give a zero normal, and no single plane passes through them.
-                If x(1) = 0 And y(1) = 0 And z(1) = 0 Then
+                ' Decimal coordinates leave a tiny residue, so the normal is rounded to 10 decimals.
+                If Math.Round(x(1), 10) = 0 And Math.Round(y(1), 10) = 0 And Math.Round(z(1), 10) = 0 Then
                     MsgBox("LOS TRES PUNTOS SON COLINEALES, NO DETERMINAN UN PLANO")
                 Else
                     XVN_P1.Text = x(1)
@@ -429,7 +430,9 @@ Partial Public Class Principal
         If VerificaDatosCompletosCalculaInterseccionRectaPlano() = True Then
             coef(1) = Val(A_P3.Text) * Val(VdX_P3.Text) + Val(B_P3.Text) * Val(VdY_P3.Text) + Val(C_P3.Text) * Val(VdZ_P3.Text)
             coef(2) = Val(A_P3.Text) * Val(PcX_P3.Text) + Val(B_P3.Text) * Val(PcY_P3.Text) + Val(C_P3.Text) * Val(PcZ_P3.Text) + Val(D_P3.Text)
-            If coef(1) <> 0 Then
+            ' Both tests round to 10 decimals, because decimal inputs leave a tiny residue where the
+            ' exact value is 0.
+            If Math.Round(coef(1), 10) <> 0 Then
                 t(1) = -coef(2) / coef(1)
                 XPI_P3.Text = Math.Round(Val(PcX_P3.Text) + t(1) * Val(VdX_P3.Text), 2)
                 YPI_P3.Text = Math.Round(Val(PcY_P3.Text) + t(1) * Val(VdY_P3.Text), 2)
@@ -441,7 +444,7 @@ Partial Public Class Principal
                 XPI_P3.Text = "---"
                 YPI_P3.Text = "---"
                 ZPI_P3.Text = "---"
-                If coef(2) = 0 Then
+                If Math.Round(coef(2), 10) = 0 Then
                     Comentario_P3.Text = "LA RECTA ESTA CONTENIDA EN EL PLANO"
                 Else
                     Comentario_P3.Text = "LA RECTA ES PARALELA AL PLANO Y NO LO CORTA"

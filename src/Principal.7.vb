@@ -73,8 +73,10 @@ Partial Public Class Principal
                 coef(5) = (Val(B1_P4.Text) * Val(C2_P4.Text)) - (Val(B2_P4.Text) * Val(C1_P4.Text))
                 ' coef(1) is the component of the cross product of the two normals along the
                 ' chosen axis. Zero means the planes are parallel, or the line lies perpendicular
-                ' to that axis. In the second case another choice of t may still work.
-                If coef(1) = 0 Then
+                ' to that axis. In the second case another choice of t may still work. It is
+                ' rounded to 10 decimals, because decimal coefficients of parallel planes leave a
+                ' tiny residue.
+                If Math.Round(coef(1), 10) = 0 Then
                     Comentarios_P4.Text = "LA RECTA DE INTERSECCIÓN NO PUEDE SER CALCULADA O NO EXISTE"
                     PcX_P4.Text = "---"
                     PcY_P4.Text = "---"
@@ -109,7 +111,7 @@ Partial Public Class Principal
                 coef(3) = (Val(A2_P4.Text) * Val(B1_P4.Text)) - (Val(A1_P4.Text) * Val(B2_P4.Text))
                 coef(4) = (Val(C1_P4.Text) * Val(D2_P4.Text)) - (Val(C2_P4.Text) * Val(D1_P4.Text))
                 coef(5) = (Val(B2_P4.Text) * Val(C1_P4.Text)) - (Val(B1_P4.Text) * Val(C2_P4.Text))
-                If coef(1) = 0 Then
+                If Math.Round(coef(1), 10) = 0 Then
                     Comentarios_P4.Text = "LA RECTA DE INTERSECCIÓN NO PUEDE SER CALCULADA O NO EXISTE"
                     PcX_P4.Text = "---"
                     PcY_P4.Text = "---"
@@ -139,7 +141,7 @@ Partial Public Class Principal
                 coef(3) = (Val(A1_P4.Text) * Val(B2_P4.Text)) - (Val(A2_P4.Text) * Val(B1_P4.Text))
                 coef(4) = (Val(C1_P4.Text) * Val(D2_P4.Text)) - (Val(C2_P4.Text) * Val(D1_P4.Text))
                 coef(5) = (Val(A2_P4.Text) * Val(C1_P4.Text)) - (Val(A1_P4.Text) * Val(C2_P4.Text))
-                If coef(1) = 0 Then
+                If Math.Round(coef(1), 10) = 0 Then
                     Comentarios_P4.Text = "LA RECTA DE INTERSECCIÓN NO PUEDE SER CALCULADA O NO EXISTE"
                     PcX_P4.Text = "---"
                     PcY_P4.Text = "---"

@@ -2,19 +2,22 @@ Public Class Planos
 
     <Fact>
     Public Sub Plano1DadaSuEcuacionAgregaPlanoYNormal()
-        Using V As New Ventana()
+        Using V As New Ventana("es-ES")
             V.Pestana(V.Form.TabPage8)
             Assert.False(V.Form.CalculaEcuacionPlano_P1.Enabled)
             V.Escribe(V.Form.A_P1, "2", V.Form.B_P1, "0", V.Form.C_P1, "0", V.Form.D_P1, "-4")
             V.Clic(V.Form.AgregarPlano_P1)
             Assert.True(V.Form.OpcionIntervaloYZ_P1.Checked)
             Assert.Equal({"N 2,0,0,-4,-2,2,-2,2,-2,2,5,X,PL1", "V 2,0,0,2,0,0,N"}, V.Registros())
+            V.Escribe(V.Form.D_P1, "-5")
+            V.Clic(V.Form.AgregarPlano_P1)
+            Assert.Equal("V 2.5,0,0,2,0,0,N", V.Registros()(3))
         End Using
     End Sub
 
     <Fact>
     Public Sub Plano1PorVectorNormalYUnPunto()
-        Using V As New Ventana()
+        Using V As New Ventana("es-ES")
             V.Pestana(V.Form.TabPage8)
             V.Clic(V.Form.OpcionIndicarVectorNormalPuntoPlano)
             V.Escribe(V.Form.XVN_P1, "1", V.Form.YVN_P1, "2", V.Form.ZVN_P1, "3", V.Form.XP_P1, "1", V.Form.YP_P1, "1", V.Form.ZP_P1, "1")
@@ -22,12 +25,16 @@ Public Class Planos
             Assert.Equal({"1", "2", "3", "-6"}, {V.Form.A_P1.Text, V.Form.B_P1.Text, V.Form.C_P1.Text, V.Form.D_P1.Text})
             V.Clic(V.Form.AgregarPlano_P1)
             Assert.Equal({"N 1,2,3,-6,-2,2,-2,2,-2,2,5,Z,PL1", "V 0,0,2,1,2,3,N", "P 1,1,1,P"}, V.Registros())
+            V.Escribe(V.Form.ZP_P1, "1.5")
+            V.Clic(V.Form.CalculaEcuacionPlano_P1)
+            V.Clic(V.Form.AgregarPlano_P1)
+            Assert.Equal({"N 1,2,3,-7.5,-2,2,-2,2,-2,2,5,Z,PL1", "V 0,0,2.5,1,2,3,N"}, V.Registros().Skip(3).Take(2))
         End Using
     End Sub
 
     <Fact>
     Public Sub Plano1PorTresPuntosNoColineales()
-        Using V As New Ventana()
+        Using V As New Ventana("es-ES")
             V.Pestana(V.Form.TabPage8)
             V.Clic(V.Form.OpcionIndicarTresPuntosPlano)
             V.Escribe(V.Form.XP1_P1, "1", V.Form.YP1_P1, "0", V.Form.ZP1_P1, "0", V.Form.XP2_P1, "0", V.Form.YP2_P1, "1", V.Form.ZP2_P1, "0",
@@ -37,6 +44,10 @@ Public Class Planos
             Assert.Equal({"1", "1", "1", "-1"}, {V.Form.A_P1.Text, V.Form.B_P1.Text, V.Form.C_P1.Text, V.Form.D_P1.Text})
             V.Clic(V.Form.AgregarPlano_P1)
             Assert.Equal({"N 1,1,1,-1,-2,2,-2,2,-2,2,5,Z,PL1", "V 0,0,1,1,1,1,N", "P 1,0,0,P", "P 0,1,0,Q", "P 0,0,1,R"}, V.Registros())
+            V.Escribe(V.Form.ZP3_P1, "1.5")
+            V.Clic(V.Form.CalculaEcuacionPlano_P1)
+            V.Clic(V.Form.AgregarPlano_P1)
+            Assert.Equal("V 0,0,1.5,1.5,1.5,1,N", V.Registros()(6))
         End Using
     End Sub
 
@@ -47,6 +58,8 @@ Public Class Planos
             V.Clic(V.Form.OpcionIndicarTresPuntosPlano)
             V.Escribe(V.Form.XP1_P1, "0", V.Form.YP1_P1, "0", V.Form.ZP1_P1, "0", V.Form.XP2_P1, "1", V.Form.YP2_P1, "1", V.Form.ZP2_P1, "1",
                       V.Form.XP3_P1, "2", V.Form.YP3_P1, "2", V.Form.ZP3_P1, "2")
+            Assert.Equal("LOS TRES PUNTOS SON COLINEALES, NO DETERMINAN UN PLANO", V.Dialogo(V.Form.CalculaEcuacionPlano_P1))
+            V.Escribe(V.Form.XP2_P1, "0.1", V.Form.YP2_P1, "0.2", V.Form.ZP2_P1, "0.3", V.Form.XP3_P1, "0.3", V.Form.YP3_P1, "0.6", V.Form.ZP3_P1, "0.9")
             Assert.Equal("LOS TRES PUNTOS SON COLINEALES, NO DETERMINAN UN PLANO", V.Dialogo(V.Form.CalculaEcuacionPlano_P1))
             V.Clic(V.Form.OpcionIndicarVectorNormalPuntoPlano)
             V.Escribe(V.Form.XVN_P1, "1", V.Form.YVN_P1, "2", V.Form.ZVN_P1, "3", V.Form.XP_P1, "1", V.Form.YP_P1, "1")
@@ -114,6 +127,9 @@ Public Class Planos
             V.Clic(V.Form.AgregarLugares_P3)
             Assert.Equal({"N 0,0,1,0,-2,2,-2,2,-2,2,5,Z,PL1", "L 0,0,5,1,0,0,-2,2,5,L1"}, V.Registros())
             RectaYPlano(V, {"0", "0", "0", "1", "0", "0"}, {"0", "0", "1", "0"})
+            Assert.Equal("LA RECTA ESTA CONTENIDA EN EL PLANO", V.Form.Comentario_P3.Text)
+            ' Decimal coefficients leave a tiny residue in n·Vd and in n·Pc + D.
+            RectaYPlano(V, {"1", "1", "1", "1", "1", "1"}, {"0.1", "0.2", "-0.3", "0"})
             Assert.Equal("LA RECTA ESTA CONTENIDA EN EL PLANO", V.Form.Comentario_P3.Text)
         End Using
     End Sub

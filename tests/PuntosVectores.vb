@@ -37,7 +37,7 @@ Public Class PuntosVectores
 
     <Fact>
     Public Sub VectorDeDosPuntosABEsBMenosAYBAEsAMenosB()
-        Using V As New Ventana()
+        Using V As New Ventana("es-ES")
             V.Pestana(V.Form.TabPage2)
             V.Clic(V.Form.OpcionCalculaVectorDosPuntos)
             V.Escribe(V.Form.Ax, "1", V.Form.Ay, "2", V.Form.Az, "3", V.Form.Bx, "4", V.Form.By, "6", V.Form.Bz, "3")
@@ -50,6 +50,11 @@ Public Class PuntosVectores
             V.Clic(V.Form.AgregarVector)
             Assert.Equal({"V 1,2,3,3,4,0,AB", "P 1,2,3,A", "P 4,6,3,B"}, V.Registros())
             Assert.Equal(3, V.Elementos().Length)
+            ' Under a decimal comma the fraction is still stored with a period.
+            V.Escribe(V.Form.Bx, "4.5")
+            V.Clic(V.Form.CalcularAB)
+            V.Clic(V.Form.AgregarVector)
+            Assert.Equal("V 1,2,3,3.5,4,0,AB", V.Registros()(3))
         End Using
     End Sub
 
@@ -76,6 +81,10 @@ Public Class PuntosVectores
             Assert.Equal({"0", "0", "1"}, {V.Form.XVC_P.Text, V.Form.YVC_P.Text, V.Form.ZVC_P.Text})
             V.Clic(V.Form.AgregarVectores2)
             Assert.Equal({"V 0,0,0,1,0,0,A", "V 0,0,0,0,1,0,B", "V 0,0,0,0,0,1,C"}, V.Registros())
+            ' The lengths read the components as Val does, as the products do: "1,5" is 1.
+            V.Escribe(V.Form.XVA_P, "1,5", V.Form.XVB_P, "2", V.Form.YVB_P, "0")
+            V.Clic(V.Form.CalculaProductos)
+            Assert.Equal("0°", V.Form.AnguloEntreVectores.Text)
         End Using
     End Sub
 

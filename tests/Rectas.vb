@@ -18,6 +18,11 @@ Public Class Rectas
             Assert.True(V.Form.FP_PiX.Enabled)
             Assert.False(V.Form.FV_PiX.Enabled)
             Assert.False(V.Form.FS_PiX.Enabled)
+            ' A component that is not a plain number is read as Val reads it, here as 1.
+            V.Escribe(V.Form.FP_PiX, "1", V.Form.FP_PiY, "2", V.Form.FP_PiZ, "3", V.Form.FP_VdX, "1/2", V.Form.FP_VdY, "0", V.Form.FP_VdZ, "6")
+            V.Clic(V.Form.DeterminaFormasRestantes)
+            Assert.True(V.Form.FS_IncluirX.Checked)
+            Assert.Equal("1/2", V.Form.FS_VdX.Text)
         End Using
     End Sub
 
@@ -63,7 +68,7 @@ Public Class Rectas
 
     <Fact>
     Public Sub Recta3DistanciaDePuntoARectaYSuSegmento()
-        Using V As New Ventana()
+        Using V As New Ventana("es-ES")
             V.Pestana(V.Form.TabPage7)
             V.Escribe(V.Form.PAX_R3, "3", V.Form.PAY_R3, "4", V.Form.PAZ_R3, "0", V.Form.PcX_R3, "0", V.Form.PcY_R3, "0", V.Form.PcZ_R3, "0",
                       V.Form.VdX_R3, "1", V.Form.VdY_R3, "0", V.Form.VdZ_R3, "0")
@@ -71,6 +76,10 @@ Public Class Rectas
             Assert.Equal("4", V.Form.DisPL.Text)
             V.Clic(V.Form.AgregaLugaresR3)
             Assert.Equal({"L 0,0,0,1,0,0,1,5,5,L", "P 3,4,0,P", "U 3,4,0,3,0,0,DistPL"}, V.Registros())
+            V.Escribe(V.Form.PAX_R3, "3.5")
+            V.Clic(V.Form.CalculaDistPL)
+            V.Clic(V.Form.AgregaLugaresR3)
+            Assert.Equal("L 0,0,0,1,0,0,1.5,5.5,5,L", V.Registros()(3))
         End Using
     End Sub
 
@@ -100,6 +109,10 @@ Public Class Rectas
             Assert.Equal("---", V.Form.PiX_L1L2.Text)
             V.Clic(V.Form.AgregaLugaresR4)
             Assert.Equal({"L 0,0,0,1,0,0,-2,2,5,L1:", "L 0,1,0,2,0,0,-2,2,5,L2:", "U 0,0,0,0,1,0,DistLL"}, V.Registros())
+            ' Decimal directions leave a tiny determinant that still means parallel.
+            DosRectas(V, {"0", "0", "0", "0.1", "0.1", "0.1"}, {"1", "0", "0", "0.3", "0.3", "0.3"})
+            Assert.Equal("LAS DOS RECTAS SON PARALELAS Y NO SE INTERSECTAN", V.Form.Comentario.Text)
+            Assert.Equal("0.82", V.Form.DisL1L2.Text)
         End Using
     End Sub
 
@@ -112,10 +125,16 @@ Public Class Rectas
             Assert.Equal({"1", "0", "0"}, {V.Form.PiX_L1L2.Text, V.Form.PiY_L1L2.Text, V.Form.PiZ_L1L2.Text})
             V.Clic(V.Form.AgregaLugaresR4)
             Assert.Equal({"L 0,0,0,1,0,0,-1,3,5,L1:", "L 1,1,0,0,1,0,-3,1,5,L2:", "P 1,0,0,P"}, V.Registros())
+            ' Decimal inputs leave a tiny residual distance between lines that meet.
+            DosRectas(V, {"0.1", "0.1", "0.1", "0.1", "0.2", "0.3"}, {"0.07", "-0.05", "0.16", "0.2", "0.7", "0.1"})
+            Assert.Equal("LAS DOS RECTAS SON DISTINTAS Y SI SE INTERSECTAN", V.Form.Comentario.Text)
 
             DosRectas(V, {"0", "0", "0", "1", "1", "1"}, {"1", "1", "1", "2", "2", "2"})
             Assert.Equal("LAS DOS RECTAS SON LA MISMA, CUALQUIER PUNTO EN ELLAS ES SU INTERSECCION", V.Form.Comentario.Text)
             Assert.Equal("0", V.Form.DisL1L2.Text)
+            ' Along an axis the other components of the direction are 0.
+            DosRectas(V, {"0", "0", "0", "1", "0", "0"}, {"2", "0", "0", "3", "0", "0"})
+            Assert.Equal("LAS DOS RECTAS SON LA MISMA, CUALQUIER PUNTO EN ELLAS ES SU INTERSECCION", V.Form.Comentario.Text)
 
             DosRectas(V, {"0", "0", "0", "1", "0", "0"}, {"0", "0", "1", "0", "1", "0"})
             Assert.Equal("LAS DOS RECTAS NO SON PARALELAS, PERO NO SE INTERSECTAN", V.Form.Comentario.Text)
@@ -132,7 +151,7 @@ Public Class Rectas
 
     <Fact>
     Public Sub Plano4RectaDeInterseccionDeDosPlanos()
-        Using V As New Ventana()
+        Using V As New Ventana("es-ES")
             V.Pestana(V.Form.TabPage11)
             Assert.False(V.Form.AgregarLugares_P4.Enabled)
             DosPlanos(V, {"1", "0", "-1", "-2"}, {"0", "1", "-1", "0"})
@@ -143,6 +162,11 @@ Public Class Rectas
             V.Clic(V.Form.OpcionTomarXt)
             DosPlanos(V, {"1", "0", "-1", "-2"}, {"0", "1", "-1", "0"})
             Assert.Equal({"0", "-2", "-2", "1", "1", "1"}, {V.Form.PcX_P4.Text, V.Form.PcY_P4.Text, V.Form.PcZ_P4.Text, V.Form.VdX_P4.Text, V.Form.VdY_P4.Text, V.Form.VdZ_P4.Text})
+            V.Clic(V.Form.OpcionTomarZt)
+            DosPlanos(V, {"2", "0", "-1", "-1"}, {"0", "1", "-1", "0"})
+            Assert.Equal({"0.5", "-1.5", "2.5"}, {V.Form.PcX_P4.Text, V.Form.Xini_P4.Text, V.Form.Xfin_P4.Text})
+            V.Clic(V.Form.AgregarLugares_P4)
+            Assert.Equal("L 0.5,0,0,0.5,1,1,-2,2,5,L", V.Registros()(5))
         End Using
     End Sub
 
@@ -156,6 +180,9 @@ Public Class Rectas
             V.Clic(V.Form.AgregarLugares_P4)
             Assert.Equal(2, V.Registros().Length)
             Assert.All(V.Registros(), Sub(r) Assert.StartsWith("N ", r))
+            V.Clic(V.Form.OpcionTomarXt)
+            DosPlanos(V, {"0.1", "0.2", "0.3", "0"}, {"0.3", "0.6", "0.9", "-1"})
+            Assert.Equal("---", V.Form.PcX_P4.Text)
             V.Escribe(V.Form.D2_P4, "")
             Assert.Equal("DEBE PRIMERO INDICAR EL VALOR DE D DE LA ECUACION DEL PLANO 2", V.Dialogo(V.Form.CalculaRectaInterseccionPlanos))
             Assert.False(V.Form.AgregarLugares_P4.Enabled)

@@ -3,8 +3,11 @@ Public Class Ventana
     Implements IDisposable
 
     Public ReadOnly Form As Principal
+    Private ReadOnly CulturaAnterior As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
 
-    Public Sub New()
+    ''' <summary>Cultura: the regional settings the window starts under, e.g. "es-ES" for a decimal comma.</summary>
+    Public Sub New(Optional Cultura As String = Nothing)
+        If Cultura IsNot Nothing Then Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(Cultura)
         Form = New Principal()
         Form.Show()
         Application.DoEvents()
@@ -89,5 +92,6 @@ Public Class Ventana
     Public Sub Dispose() Implements IDisposable.Dispose
         Form.Dispose()
         Application.DoEvents()
+        Threading.Thread.CurrentThread.CurrentCulture = CulturaAnterior
     End Sub
 End Class
