@@ -180,13 +180,14 @@ Partial Public Class Principal
 
             If (Math.Abs(coef(7)) <= 0.000000000001 * coef(1) * -coef(5)) Then
                 'SISTEMA DEFICIENTE...ANALIZAR
-                ' coef(8..10) is (Pc2-Pc1)×d1, which is zero when the known point of L2 lies on L1.
+                ' coef(8..10) is (Pc2-Pc1)×d1, which is zero when the known point of L2 lies on L1;
+                ' its length over |d1| = Sqrt(coef(1)) is the distance from that point to L1.
                 ' Dividing Pc2-Pc1 by d1 axis by axis would give 0/0 on an axis where d1 is 0.
                 coef(8) = (Val(PcY_L2.Text) - Val(PcY_L1.Text)) * Val(VdZ_L1.Text) - (Val(PcZ_L2.Text) - Val(PcZ_L1.Text)) * Val(VdY_L1.Text)
                 coef(9) = (Val(PcZ_L2.Text) - Val(PcZ_L1.Text)) * Val(VdX_L1.Text) - (Val(PcX_L2.Text) - Val(PcX_L1.Text)) * Val(VdZ_L1.Text)
                 coef(10) = (Val(PcX_L2.Text) - Val(PcX_L1.Text)) * Val(VdY_L1.Text) - (Val(PcY_L2.Text) - Val(PcY_L1.Text)) * Val(VdX_L1.Text)
 
-                If (Math.Round(CalculaMagnitudVector(coef(8), coef(9), coef(10)) / CalculaMagnitudVector(Val(VdX_L1.Text), Val(VdY_L1.Text), Val(VdZ_L1.Text)), 10) = 0) Then
+                If (Math.Round(CalculaMagnitudVector(coef(8), coef(9), coef(10)) / Math.Sqrt(coef(1)), 10) = 0) Then
                     'EL PUNTO CONOCIDO DE LA RECTA 2 ESTA EN LA RECTA 1, QUIERE DECIR QUE ES LA MISMA RECTA
                     t(1) = 0
                     t(2) = 0
