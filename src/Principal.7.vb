@@ -238,9 +238,8 @@ Partial Public Class Principal
 
     Private Sub EliminarTodosLosLugares_Click(sender As Object, e As EventArgs) Handles EliminarTodosLosLugares.Click
         Dim Respuesta As Integer
-        ' 6 is the Yes result of a YesNo message box.
         Respuesta = MsgBox("¿EN VERDAD DESEA BORRAR TODOS LOS LUGARES GEOMÉTRICOS GENERADOS?" & ListadoLugaresGeometricos.SelectedIndex, MsgBoxStyle.YesNo)
-        If Respuesta = 6 Then
+        If Respuesta = vbYes Then
             ' Items are removed from the last index down, so the indexes still to be removed stay
             ' valid.
             For Pos As Integer = ListadoLugaresGeometricos.Items.Count - 1 To 0 Step -1
