@@ -263,17 +263,14 @@ Salida:
         AgregarR2.Enabled = False
     End Sub
     Private Sub CalculaEcuacionR2_Click(sender As Object, e As EventArgs) Handles CalculaEcuacionR2.Click
-        Dim Reporte As Boolean
         If OpcionCalculaVectorialConVdyPc.Checked = True Then
-            Reporte = VerificaDatosCompletosOpcionCalculaVectorialConVdyPc()
-            If Reporte = True Then
+            If VerificaDatosCompletosOpcionCalculaVectorialConVdyPc() = True Then
                 EcuacionVectorial.Text = "<x,y,z>=<" & R2_PcX.Text & "," & R2_PcY.Text & "," & R2_PcZ.Text & "> + t <" & R2_VdX.Text & "," & R2_VdY.Text & "," & R2_VdZ.Text & ">"
                 AgregarR2.Enabled = True
             End If
         End If
         If OpcionCalculaVectorialConAyB.Checked = True Then
-            Reporte = VerificaDatosCompletosOpcionCalculaVectorialConAyB()
-            If Reporte = True Then
+            If VerificaDatosCompletosOpcionCalculaVectorialConAyB() = True Then
                 ' The chosen point is written into the Pc fields, so the equation text is always
                 ' built from the Pc and Vd fields.
                 If R2_UsarA.Checked = True Then
@@ -307,7 +304,6 @@ Salida:
     ''' Only empty fields are rejected. Non-numeric text passes here and reads as 0 through Val.
     ''' </summary>
     Function VerificaDatosCompletosOpcionCalculaVectorialConAyB() As Boolean
-        Dim Reporte As Boolean = False
         If R2_PAX.Text = "" Then
             MsgBox("DEBE INCICAR PRIMERO LA COMPONENTE X DEL PUNTO A...")
             R2_PAX.Focus()
@@ -338,11 +334,9 @@ Salida:
             R2_PBZ.Focus()
             Exit Function
         End If
-        Reporte = True
-        Return Reporte
+        Return True
     End Function
     Function VerificaDatosCompletosOpcionCalculaVectorialConVdyPc() As Boolean
-        Dim Reporte As Boolean = False
         If R2_VdX.Text = "" Then
             MsgBox("DEBE INCICAR PRIMERO LA COMPONENTE X DEL VECTOR DIRECTOR...")
             R2_VdX.Focus()
@@ -373,8 +367,7 @@ Salida:
             R2_PcZ.Focus()
             Exit Function
         End If
-        Reporte = True
-        Return Reporte
+        Return True
     End Function
     Private Sub CalculaProductos_Click(sender As Object, e As EventArgs) Handles CalculaProductos.Click
         Dim ProdPuntoResult, Anguloresult, AuxMagnVA, AuxMagnVB As Double
@@ -433,9 +426,7 @@ Salida:
     ''' The result is the Euclidean length, for example &lt;3,4,0&gt; gives Sqrt(9+16+0)=5.
     ''' </summary>
     Function CalculaMagnitudVector(vx As Double, vy As Double, vz As Double) As Double
-        Dim Magnitud As Double
-        Magnitud = Math.Sqrt(vx * vx + vy * vy + vz * vz)
-        Return Magnitud
+        Return Math.Sqrt(vx * vx + vy * vy + vz * vz)
     End Function
 
     ''' <summary>
