@@ -133,7 +133,7 @@ Partial Public Class Principal
         StreamArchivo = System.IO.File.Create(NombreArchivoDatos)
         Dim Lugar As Integer
         Dim NDatos As Integer
-        Dim u() As Byte
+        Dim BytesDatos() As Byte
         Dim LugaresSeleccionados As String = ""
         NDatos = 0
         ' Lugar indexes both the list's checked state and LugaresGeometricos, so the two must keep
@@ -149,8 +149,8 @@ Partial Public Class Principal
         Next
         ' GetBytes adds no byte-order mark; the True flag only affects GetPreamble. Records are
         ' joined by CRLF with none after the last one, and with nothing checked the file is empty.
-        u = New System.Text.UTF8Encoding(True).GetBytes(LugaresSeleccionados)
-        StreamArchivo.Write(u, 0, u.Length)
+        BytesDatos = New System.Text.UTF8Encoding(True).GetBytes(LugaresSeleccionados)
+        StreamArchivo.Write(BytesDatos, 0, BytesDatos.Length)
         StreamArchivo.Close() 'Cerrar el archivo
         ' The file is closed first so the plotting program can open it; Shell returns without
         ' waiting for G3D.exe to finish.
