@@ -32,7 +32,7 @@ Partial Class Principal
     Friend WithEvents Label109 As Label
     Friend WithEvents XP1_P1 As TextBox
     Friend WithEvents Label110 As Label
-    Friend WithEvents OpcionIntervaloXY As GroupBox
+    Friend WithEvents GrupoDatosGrafico_P1 As GroupBox
     Friend WithEvents NPuntos_P1 As TextBox
     Friend WithEvents Label131 As Label
     Friend WithEvents Xfin_P1 As TextBox

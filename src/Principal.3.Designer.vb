@@ -717,7 +717,7 @@ Partial Class Principal
         '
         'TabPage8
         '
-        Me.TabPage8.Controls.Add(Me.OpcionIntervaloXY)
+        Me.TabPage8.Controls.Add(Me.GrupoDatosGrafico_P1)
         Me.TabPage8.Controls.Add(Me.GroupBox12)
         Me.TabPage8.Location = New System.Drawing.Point(4, 22)
         Me.TabPage8.Name = "TabPage8"
@@ -726,32 +726,32 @@ Partial Class Principal
         Me.TabPage8.Text = "PLANO-1"
         Me.TabPage8.UseVisualStyleBackColor = True
         '
-        'OpcionIntervaloXY
+        'GrupoDatosGrafico_P1
         '
-        Me.OpcionIntervaloXY.Controls.Add(Me.AgregarPlano_P1)
-        Me.OpcionIntervaloXY.Controls.Add(Me.OpcionIntervaloYZ_P1)
-        Me.OpcionIntervaloXY.Controls.Add(Me.OpcionIntervaloXZ_P1)
-        Me.OpcionIntervaloXY.Controls.Add(Me.OpcionIntervaloXY_P1)
-        Me.OpcionIntervaloXY.Controls.Add(Me.Zfin_P1)
-        Me.OpcionIntervaloXY.Controls.Add(Me.Zini_P1)
-        Me.OpcionIntervaloXY.Controls.Add(Me.Label136)
-        Me.OpcionIntervaloXY.Controls.Add(Me.Yfin_P1)
-        Me.OpcionIntervaloXY.Controls.Add(Me.Yini_P1)
-        Me.OpcionIntervaloXY.Controls.Add(Me.Label132)
-        Me.OpcionIntervaloXY.Controls.Add(Me.NPuntos_P1)
-        Me.OpcionIntervaloXY.Controls.Add(Me.Label131)
-        Me.OpcionIntervaloXY.Controls.Add(Me.Xfin_P1)
-        Me.OpcionIntervaloXY.Controls.Add(Me.Xini_P1)
-        Me.OpcionIntervaloXY.Controls.Add(Me.Label133)
-        Me.OpcionIntervaloXY.Controls.Add(Me.Label134)
-        Me.OpcionIntervaloXY.Controls.Add(Me.EtiquetaPlano_P1)
-        Me.OpcionIntervaloXY.Controls.Add(Me.Label135)
-        Me.OpcionIntervaloXY.Location = New System.Drawing.Point(5, 313)
-        Me.OpcionIntervaloXY.Name = "OpcionIntervaloXY"
-        Me.OpcionIntervaloXY.Size = New System.Drawing.Size(410, 129)
-        Me.OpcionIntervaloXY.TabIndex = 2
-        Me.OpcionIntervaloXY.TabStop = False
-        Me.OpcionIntervaloXY.Text = "DATOS GRAFICO"
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.AgregarPlano_P1)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.OpcionIntervaloYZ_P1)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.OpcionIntervaloXZ_P1)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.OpcionIntervaloXY_P1)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.Zfin_P1)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.Zini_P1)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.Label136)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.Yfin_P1)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.Yini_P1)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.Label132)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.NPuntos_P1)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.Label131)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.Xfin_P1)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.Xini_P1)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.Label133)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.Label134)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.EtiquetaPlano_P1)
+        Me.GrupoDatosGrafico_P1.Controls.Add(Me.Label135)
+        Me.GrupoDatosGrafico_P1.Location = New System.Drawing.Point(5, 313)
+        Me.GrupoDatosGrafico_P1.Name = "GrupoDatosGrafico_P1"
+        Me.GrupoDatosGrafico_P1.Size = New System.Drawing.Size(410, 129)
+        Me.GrupoDatosGrafico_P1.TabIndex = 2
+        Me.GrupoDatosGrafico_P1.TabStop = False
+        Me.GrupoDatosGrafico_P1.Text = "DATOS GRAFICO"
         '
         'AgregarPlano_P1
         '
