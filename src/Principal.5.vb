@@ -212,7 +212,7 @@ Partial Public Class Principal
                     x(2) = Val(PcX_L2.Text)
                     y(2) = Val(PcY_L2.Text)
                     z(2) = Val(PcZ_L2.Text)
-                    distancia = CalculaMagnitudVector(x(1) - Val(PcX_L2.Text), y(1) - Val(PcY_L2.Text), z(1) - Val(PcZ_L2.Text))
+                    distancia = CalculaMagnitudVector(x(1) - x(2), y(1) - y(2), z(1) - z(2))
                     DisL1L2.Text = Math.Round(distancia, 2)
                     PiX_L1L2.Text = "---"
                     PiY_L1L2.Text = "---"
